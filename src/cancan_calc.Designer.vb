@@ -881,7 +881,7 @@ Public Partial Class cancan_calc
         Me.wpnatk.Location = New System.Drawing.Point(111, 43)
         Me.wpnatk.Name = "wpnatk"
         Me.wpnatk.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.wpnatk.Size = New System.Drawing.Size(108, 12)
+        Me.wpnatk.Size = New System.Drawing.Size(108, 17)
         Me.wpnatk.TabIndex = 102
         Me.wpnatk.Text = "攻撃力"
         '
@@ -893,7 +893,7 @@ Public Partial Class cancan_calc
         Me.starqt.Location = New System.Drawing.Point(399, 115)
         Me.starqt.Name = "starqt"
         Me.starqt.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.starqt.Size = New System.Drawing.Size(44, 12)
+        Me.starqt.Size = New System.Drawing.Size(44, 17)
         Me.starqt.TabIndex = 92
         Me.starqt.Text = "Label28"
         '
@@ -945,7 +945,7 @@ Public Partial Class cancan_calc
         Me.price.Location = New System.Drawing.Point(383, 216)
         Me.price.Name = "price"
         Me.price.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.price.Size = New System.Drawing.Size(60, 12)
+        Me.price.Size = New System.Drawing.Size(60, 17)
         Me.price.TabIndex = 82
         Me.price.Text = "Label38"
         Me.price.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1012,7 +1012,7 @@ Public Partial Class cancan_calc
         Me.cost_sum.Location = New System.Drawing.Point(384, 168)
         Me.cost_sum.Name = "cost_sum"
         Me.cost_sum.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cost_sum.Size = New System.Drawing.Size(60, 12)
+        Me.cost_sum.Size = New System.Drawing.Size(60, 17)
         Me.cost_sum.TabIndex = 77
         Me.cost_sum.Text = "Label38"
         Me.cost_sum.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1159,7 +1159,7 @@ Public Partial Class cancan_calc
         Me.miss3per.Location = New System.Drawing.Point(287, 192)
         Me.miss3per.Name = "miss3per"
         Me.miss3per.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.miss3per.Size = New System.Drawing.Size(50, 12)
+        Me.miss3per.Size = New System.Drawing.Size(50, 17)
         Me.miss3per.TabIndex = 60
         Me.miss3per.Text = "0%"
         Me.miss3per.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -1185,7 +1185,7 @@ Public Partial Class cancan_calc
         Me.sucper.Location = New System.Drawing.Point(287, 168)
         Me.sucper.Name = "sucper"
         Me.sucper.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.sucper.Size = New System.Drawing.Size(50, 12)
+        Me.sucper.Size = New System.Drawing.Size(50, 17)
         Me.sucper.TabIndex = 54
         Me.sucper.Text = "0%"
         Me.sucper.TextAlign = System.Drawing.ContentAlignment.TopCenter
