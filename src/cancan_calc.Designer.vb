@@ -547,7 +547,7 @@ Public Partial Class cancan_calc
         Me.Label19.Location = New System.Drawing.Point(8, 91)
         Me.Label19.Name = "Label19"
         Me.Label19.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label19.Size = New System.Drawing.Size(50, 13)
+        Me.Label19.Size = New System.Drawing.Size(50, 17)
         Me.Label19.TabIndex = 45
         Me.Label19.Text = "属性石"
         Me.Label19.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -560,7 +560,7 @@ Public Partial Class cancan_calc
         Me.Label18.Location = New System.Drawing.Point(8, 65)
         Me.Label18.Name = "Label18"
         Me.Label18.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label18.Size = New System.Drawing.Size(50, 13)
+        Me.Label18.Size = New System.Drawing.Size(50, 17)
         Me.Label18.TabIndex = 44
         Me.Label18.Text = "鋼鉄"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -573,7 +573,7 @@ Public Partial Class cancan_calc
         Me.Label17.Location = New System.Drawing.Point(8, 40)
         Me.Label17.Name = "Label17"
         Me.Label17.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label17.Size = New System.Drawing.Size(50, 13)
+        Me.Label17.Size = New System.Drawing.Size(50, 17)
         Me.Label17.TabIndex = 43
         Me.Label17.Text = "鉄"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.TopCenter
