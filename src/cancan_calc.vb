@@ -31,6 +31,8 @@ Public Class cancan_calc
 
     Private Sub initset(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         kanasiki_hosei = {0, 0, 3, 5, 10}
+        ' Seeds Rnd from the clock, so 10本ノック does not repeat the same draws at every start.
+        Randomize()
 
         Call wpn_load()
         Call zai_load()
@@ -167,7 +169,8 @@ Public Class cancan_calc
                 cost_sum.Text = Int(per_cost)
                 ' Price covers the failures: cost / rate × 100, then the margin of 5% per rieki
                 ' step. Example: cost 10000, rate 80, +10% gives 10000 / 80 × 100 × 1.1 = 13750.
-                price.Text = Int(per_cost / wpn_per * 100 * (1 + rieki.SelectedIndex * 0.05))
+                ' Worked in Decimal, multiplying first, so an exact price is not cut to one less.
+                price.Text = Int(CDec(per_cost) * (100 + rieki.SelectedIndex * 5) / CDec(wpn_per))
             Else
                 wpn_per = 0
                 cost_sum.Text = ""
@@ -179,8 +182,8 @@ Public Class cancan_calc
             wpn_per = System.Math.Round(wpn_per, 1)
             sucper.Text = wpn_per & "%"
             ' Chance of three failures in a row, cut down to 0.1%. Example: rate 80 gives 0.2³ =
-            ' 0.008, shown as 0.8%.
-            miss3per.Text = Int((((100 - wpn_per) / 100) ^ 3) * 1000) / 10 & "%"
+            ' 0.008, shown as 0.8%. Cubing 100 - rate keeps 70 exact, so 30% shows 34.3%.
+            miss3per.Text = Int((100 - wpn_per) ^ 3 / 1000) / 10 & "%"
         End If
     End Sub
 
@@ -489,8 +492,12 @@ Public Class cancan_calc
                 FileClose(1)
                 MessageBox.Show("データを読み込みました", "データ読み込み", MessageBoxButtons.OK)
                 fileopenfrag = False
-                ' Reloads prices so saved edits to material costs take effect.
+                ' Reloads prices so saved edits to material costs take effect, and shows them
+                ' in the cost boxes.
                 Call zai_load()
+                Call wpnlist_SelectedIndexChanged(sender, e)
+                Call zokusei_SelectedIndexChanged(sender, e)
+                Call star_SelectedIndexChanged(sender, e)
                 Call wpnnaming()
                 Call dex_luk_calc()
             End If

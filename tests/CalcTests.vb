@@ -110,6 +110,13 @@ Public Class CalcTests
     Public Sub WeaponRateFollowsSkillStudyAnvilAndLevel()
         Using form = Start()
             Assert.Equal({"0%", "100%"}, {form.sucper.Text, form.miss3per.Text})
+            ' 0.2 × 48 + 0.4 = 10, + 15 for a level 3 weapon, + 5 for skill Lv1; 0.7³ = 0.343
+            Ctl(form, "job").Value = 48
+            form.wpnlist.SelectedItem = "グラディウス"
+            form.wpnlv_0.SelectedIndex = 1
+            Assert.Equal({"30%", "34.3%"}, {form.sucper.Text, form.miss3per.Text})
+            Ctl(form, "job").Value = 0
+            form.wpnlist.SelectedItem = "ナイフ"
             form.all3.PerformClick()
             For i = 0 To 6
                 Assert.Equal(3, Ctl(form, "wpnlv_" & i).SelectedIndex)
@@ -182,6 +189,10 @@ Public Class CalcTests
             Assert.Equal({"1200", "1986"}, {form.cost_sum.Text, form.price.Text})
             form.rieki.SelectedIndex = 2
             Assert.Equal("2185", form.price.Text)
+            ' At 70%, +5%: 1200 / 70 × 100 × 1.05 = 1800 exactly
+            Ctl(form, "job").Value = 48
+            form.rieki.SelectedIndex = 1
+            Assert.Equal("1800", form.price.Text)
             form.rieki.SelectedIndex = 0
             form.star.SelectedIndex = 2
             form.zokusei.SelectedIndex = 1
@@ -223,6 +234,27 @@ Public Class CalcTests
             form.all3.PerformClick()
             Assert.Equal({"10本中、10本成功しました。"}, Answer(Sub() Ctl(form, "tencount").PerformClick()))
         End Using
+        ' Two starts at 50.4% draw differently. Each runs on a new thread, where the VB runtime's
+        ' random state is the one a new program starts with.
+        Dim runs As New List(Of String)
+        For run = 1 To 2
+            Dim starter As New Threading.Thread(
+                Sub()
+                    Using form = Start()
+                        form.wpnlv_0.SelectedIndex = 1
+                        runs.Add(String.Join(" ", Answer(Sub()
+                                                             For i = 1 To 10
+                                                                 Ctl(form, "tencount").PerformClick()
+                                                             Next
+                                                         End Sub)))
+                    End Using
+                End Sub)
+            starter.SetApartmentState(Threading.ApartmentState.STA)
+            starter.Start()
+            starter.Join()
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.NotEqual(runs(0), runs(1))
     End Sub
 
     <Fact>
@@ -291,7 +323,10 @@ Public Class CalcTests
         Using form = New cancan_calc
             form.Show()
             form.zai1cost.Text = "900"
+            form.star.SelectedIndex = 1
+            form.starcost.Text = "3000"
             Assert.Equal({"データを読み込みます", "データを読み込みました"}, Answer(Sub() form.loadbutton.PerformClick()))
+            Assert.Equal({"500", "2500"}, {form.zai1cost.Text, form.starcost.Text})
             Assert.Equal("鍛冶屋", form.bsname.Text)
             Assert.Equal({45D, 7D, 90D, 31D, 30D, 21D}, {Ctl(form, "job").Value, Ctl(form, "wpnins").Value, Ctl(form, "dex1").Value, Ctl(form, "dex2").Value, Ctl(form, "luk1").Value, Ctl(form, "luk2").Value})
             Dim levels As New List(Of Integer) From {Ctl(form, "kanasiki").SelectedIndex, form.ironlv.SelectedIndex, form.steellv.SelectedIndex, form.ellementlv.SelectedIndex}
@@ -300,9 +335,9 @@ Public Class CalcTests
             Next
             Assert.Equal({3, 1, 2, 5, 1, 2, 3, 3, 3, 3, 0}, levels)
             Assert.Equal({True, False, True}, {Ctl(form, "bless").Checked, Ctl(form, "gloria").Checked, Ctl(form, "gospel").Checked})
-            ' 0.2 × 45 + 0.1 × (90 + 31 + 30 + 21) = 26.2; + 5 anvil + 7 study + 45 level 1 + 5 skill Lv1
-            Assert.Equal({"88.2%", "1500"}, {form.sucper.Text, form.cost_sum.Text})
-            Assert.Equal({"鍛冶屋のナイフ", "76.2%"}, {form.wpnname.Text, form.iron.Text})
+            ' 0.2 × 45 + 0.1 × (90 + 31 + 30 + 21) = 26.2; + 5 anvil + 7 study + 45 level 1 + 5 skill Lv1 - 15 star
+            Assert.Equal({"73.2%", "4000"}, {form.sucper.Text, form.cost_sum.Text})
+            Assert.Equal({"プチ強い鍛冶屋のナイフ", "76.2%"}, {form.wpnname.Text, form.iron.Text})
         End Using
     End Sub
 
