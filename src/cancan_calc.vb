@@ -228,46 +228,46 @@ Public Class cancan_calc
 
     Private Sub wpnlist_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wpnlist.SelectedIndexChanged
         '選択された武器に必要な材料を設定する
-        Dim num As Short
+        Dim wpnnum As Short
         ' The list is 0-based and wpndata is 1-based, so list row 0 is record 1.
-        num = wpnlist.SelectedIndex + 1
+        wpnnum = wpnlist.SelectedIndex + 1
 
         '材料の必要性確認とデータの選定
-        If wpndata(num).zai1 > 0 Then
+        If wpndata(wpnnum).zai1 > 0 Then
             zai1.Visible = True
             zai1cost.Visible = True
             zai1qt.Visible = True
-            zai1.Text = zaidata(wpndata(num).zai1).name
+            zai1.Text = zaidata(wpndata(wpnnum).zai1).name
             ' Setting this text fires zai1cost_TextChanged, which writes the same price back and
             ' recomputes.
-            zai1cost.Text = zaidata(wpndata(num).zai1).price
-            zai1qt.Text = "×" & wpndata(num).zai1_no
+            zai1cost.Text = zaidata(wpndata(wpnnum).zai1).price
+            zai1qt.Text = "×" & wpndata(wpnnum).zai1_no
         Else
             zai1.Visible = False
             zai1cost.Visible = False
             zai1qt.Visible = False
         End If
 
-        If wpndata(num).zai2 > 0 Then
+        If wpndata(wpnnum).zai2 > 0 Then
             zai2.Visible = True
             zai2cost.Visible = True
             zai2qt.Visible = True
-            zai2.Text = zaidata(wpndata(num).zai2).name
-            zai2cost.Text = zaidata(wpndata(num).zai2).price
-            zai2qt.Text = "×" & wpndata(num).zai2_no
+            zai2.Text = zaidata(wpndata(wpnnum).zai2).name
+            zai2cost.Text = zaidata(wpndata(wpnnum).zai2).price
+            zai2qt.Text = "×" & wpndata(wpnnum).zai2_no
         Else
             zai2.Visible = False
             zai2cost.Visible = False
             zai2qt.Visible = False
         End If
 
-        If wpndata(num).zai3 > 0 Then
+        If wpndata(wpnnum).zai3 > 0 Then
             zai3.Visible = True
             zai3cost.Visible = True
             zai3qt.Visible = True
-            zai3.Text = zaidata(wpndata(num).zai3).name
-            zai3cost.Text = zaidata(wpndata(num).zai3).price
-            zai3qt.Text = "×" & wpndata(num).zai3_no
+            zai3.Text = zaidata(wpndata(wpnnum).zai3).name
+            zai3cost.Text = zaidata(wpndata(wpnnum).zai3).price
+            zai3qt.Text = "×" & wpndata(wpnnum).zai3_no
         Else
             zai3.Visible = False
             zai3cost.Visible = False
@@ -275,21 +275,21 @@ Public Class cancan_calc
         End If
 
         ' A weapon level outside 1..3 leaves the previous hammer text in place.
-        If wpndata(num).lv = 1 Then
+        If wpndata(wpnnum).lv = 1 Then
             hummer.Text = "鋼鉄の金槌"
             hummercost.Text = "1000"
         Else
-            If wpndata(num).lv = 2 Then
+            If wpndata(wpnnum).lv = 2 Then
                 hummer.Text = "黄金の金槌"
                 hummercost.Text = "3000"
             Else
-                If wpndata(num).lv = 3 Then
+                If wpndata(wpnnum).lv = 3 Then
                     hummer.Text = "オリデオコンの金槌"
                     hummercost.Text = "5000"
                 End If
             End If
         End If
-        wpnatk.Text = "攻撃力 " & wpndata(num).atk
+        wpnatk.Text = "攻撃力 " & wpndata(wpnnum).atk
         Call wpnnaming()
         Call dex_luk_calc()
     End Sub
@@ -300,7 +300,7 @@ Public Class cancan_calc
     ''' </summary>
     Private Sub wpnnaming()
         Dim namebuff As String
-        Dim num As Short = wpnlist.SelectedIndex + 1
+        Dim wpnnum As Short = wpnlist.SelectedIndex + 1
         namebuff = ""
 
         If star.SelectedIndex = 1 Then
@@ -327,7 +327,7 @@ Public Class cancan_calc
                 End If
             End If
         End If
-        namebuff = namebuff & wpndata(num).name
+        namebuff = namebuff & wpndata(wpnnum).name
 
         wpnname.Text = namebuff
     End Sub
@@ -572,30 +572,30 @@ Public Class cancan_calc
     End Sub
 
     Private Sub zai1cost_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zai1cost.TextChanged
-        Dim num As Short
-        num = wpnlist.SelectedIndex + 1
+        Dim wpnnum As Short
+        wpnnum = wpnlist.SelectedIndex + 1
         ' Only the first character is tested, so an empty box or one starting with a non-digit
         ' leaves the stored price unchanged. Val takes the leading number.
         If Char.IsNumber(zai1cost.Text) Then
-            zaidata(wpndata(num).zai1).price = Val(zai1cost.Text)
+            zaidata(wpndata(wpnnum).zai1).price = Val(zai1cost.Text)
         End If
         Call dex_luk_calc()
     End Sub
 
     Private Sub zai2cost_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zai2cost.TextChanged
-        Dim num As Short
-        num = wpnlist.SelectedIndex + 1
+        Dim wpnnum As Short
+        wpnnum = wpnlist.SelectedIndex + 1
         If Char.IsNumber(zai2cost.Text) Then
-            zaidata(wpndata(num).zai2).price = Val(zai2cost.Text)
+            zaidata(wpndata(wpnnum).zai2).price = Val(zai2cost.Text)
         End If
         Call dex_luk_calc()
     End Sub
 
     Private Sub zai3cost_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zai3cost.TextChanged
-        Dim num As Short
-        num = wpnlist.SelectedIndex + 1
+        Dim wpnnum As Short
+        wpnnum = wpnlist.SelectedIndex + 1
         If Char.IsNumber(zai3cost.Text) Then
-            zaidata(wpndata(num).zai3).price = Val(zai3cost.Text)
+            zaidata(wpndata(wpnnum).zai3).price = Val(zai3cost.Text)
         End If
         Call dex_luk_calc()
     End Sub
