@@ -77,7 +77,7 @@ Public Class cancan_calc
 
     Private Sub dex_luk_calc()
         Dim per_cost As Single
-        Dim tmp_calc As Single
+        Dim stat_bonus As Single
         Dim wpnnum As Short
 
         ' While the load button is restoring settings, each control change would rerun this
@@ -91,22 +91,22 @@ Public Class cancan_calc
 
             ' Shared stat bonus: 0.2 per job level plus 0.1 per point of total Dex and Luk.
             ' Example: job 50, Dex 99+20, Luk 1+1 gives 10 + 12.1 = 22.1.
-            tmp_calc = 0.2 * job.Value + 0.1 * (dex1.Value + dex2.Value + luk1.Value + luk2.Value)
+            stat_bonus = 0.2 * job.Value + 0.1 * (dex1.Value + dex2.Value + luk1.Value + luk2.Value)
             ' Refining rates use level 0 to mean no skill, shown as 0%. Example: with the 22.1
             ' above, iron at Lv5 is 22.1 + 45 + 25 = 92.1%.
             If ironlv.SelectedIndex > 0 Then
-                Me.iron.Text = (tmp_calc + 45 + ironlv.SelectedIndex * 5) & "%"
+                Me.iron.Text = (stat_bonus + 45 + ironlv.SelectedIndex * 5) & "%"
             Else : Me.iron.Text = "0%"
             End If
             If steellv.SelectedIndex > 0 Then
-                Me.steel.Text = (tmp_calc + 35 + steellv.SelectedIndex * 5) & "%"
+                Me.steel.Text = (stat_bonus + 35 + steellv.SelectedIndex * 5) & "%"
             Else : Me.steel.Text = "0%"
             End If
             If ellementlv.SelectedIndex > 0 Then
-                Me.ellementstone.Text = (tmp_calc + 15 + ellementlv.SelectedIndex * 5) & "%"
+                Me.ellementstone.Text = (stat_bonus + 15 + ellementlv.SelectedIndex * 5) & "%"
             Else : Me.ellementstone.Text = "0%"
             End If
-            wpn_per = tmp_calc
+            wpn_per = stat_bonus
             ' SelectedIndex is -1 when nothing is chosen. kanasiki_hosei has one entry per anvil
             ' item, in list order.
             If kanasiki.SelectedIndex >= 0 Then wpn_per += kanasiki_hosei(kanasiki.SelectedIndex)
