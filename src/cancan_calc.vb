@@ -506,7 +506,6 @@ Public Class cancan_calc
 
     Private Sub savebutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles savebutton.Click
         Dim buff As Short
-        Dim namebuff As String = ""
 
         ' Saving overwrites both files but also requires them to exist.
         If System.IO.File.Exists("bswsdata.txt") = False Or System.IO.File.Exists("zairyou2.txt") = False Then
@@ -514,8 +513,7 @@ Public Class cancan_calc
         Else
             If MessageBox.Show("データを保存します", "データ保存", MessageBoxButtons.OKCancel) = DialogResult.OK Then
                 FileOpen(1, "bswsdata.txt", OpenMode.Output)
-                namebuff = bsname.Text
-                Write(1, namebuff)
+                Write(1, bsname.Text)
                 buff = job.Value
                 Write(1, buff)
                 buff = wpnins.Value
